@@ -157,4 +157,8 @@ Public Class CreateAsset
             AsName.Text = labName.Text & "-" & proname.Text & "-0" & ds.Tables("ASNAME").Rows.Count + 1
         End If
     End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
+    End Sub
 End Class

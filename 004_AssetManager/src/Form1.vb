@@ -4,7 +4,7 @@ Public Class Form1
     ''' reference to this window.
     ''' </summary>
     Public Shared UserName As String
-    Dim con As New System.Data.OleDb.OleDbConnection(My.Settings.BrataVoConnectionString)
+    Dim con As New System.Data.OleDb.OleDbConnection(Global.My.Settings.BrataVoConnectionString)
 
     Dim dt As New DataTable
 
@@ -214,7 +214,9 @@ Public Class Form1
     End Sub
 
     Private Sub StockToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StockToolStripMenuItem1.Click
-
+        Stock_details.MdiParent = Me
+        Stock_details.DataGridView1.ReadOnly = True
+        Stock_details.Show()
     End Sub
 
     Private Sub ExtendedHardWareDetailToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

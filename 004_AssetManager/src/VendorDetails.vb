@@ -19,4 +19,8 @@ Public Class VendorDetails
         com.ExecuteNonQuery()
         con.Close()
     End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
+    End Sub
 End Class

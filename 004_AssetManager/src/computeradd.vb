@@ -239,4 +239,8 @@ Public Class ComputerAdd
         MsgBox("No Vendor Found In Database " & vbCrLf & "To Add A Rental Machine You Need A Vendor" & vbCrLf & "To Add a Vendor Go to " & vbCrLf & "Organisation Details --> Add New Rental Vendor", MsgBoxStyle.Information, "Error Adding Rental Computer")
         Me.Close()
     End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
+    End Sub
 End Class

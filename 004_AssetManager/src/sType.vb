@@ -17,4 +17,8 @@ Public Class sType
         com.ExecuteNonQuery()
         con.Close()
     End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
+    End Sub
 End Class

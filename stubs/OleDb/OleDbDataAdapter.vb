@@ -1,0 +1,16 @@
+' Stand-in for System.Data.OleDb's data adapter: DbDataAdapter's own Fill and Update do the work
+' through the OleDb stand-in's commands.
+Imports System.Data.Common
+
+Namespace Global.System.Data.OleDb
+    Public Class OleDbDataAdapter
+        Inherits DbDataAdapter
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(ByVal selectCommand As OleDbCommand)
+            Me.SelectCommand = selectCommand
+        End Sub
+    End Class
+End Namespace

@@ -1,0 +1,87 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Threading
+Imports Mono.Data.Sqlite
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs a test as the program runs: on a thread of its own, so Form1 and the other default forms
+''' are new, in a new current folder that holds a database made from bratavo.sql and auto.db.
+''' </summary>
+Module Ui
+    Public ReadOnly Property Main As Asset_Manager.Form1
+        Get
+            Return Asset_Manager.My.MyProject.Forms.Form1
+        End Get
+    End Property
+
+    Public Sub Run(ByVal test As Action)
+        Dim here As String = AppDomain.CurrentDomain.BaseDirectory
+        Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(folder)
+        File.Copy(Path.Combine(here, "auto.db"), Path.Combine(folder, "auto.db"))
+        Directory.SetCurrentDirectory(folder)
+        Sql(File.ReadAllText(Path.Combine(here, "bratavo.sql")))
+        Dim failure As Exception = Nothing
+        Dim thread As New Thread(Sub()
+                                     Try
+                                         Main.Show()
+                                         test()
+                                     Catch ex As Exception
+                                         failure = ex
+                                     Finally
+                                         For Each form As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                             form.Dispose()
+                                         Next
+                                     End Try
+                                 End Sub)
+        thread.SetApartmentState(ApartmentState.STA)
+        thread.Start()
+        thread.Join()
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    ''' <summary>Runs SQL on the current folder's bratavo.ddb and returns the first value.</summary>
+    Public Function Sql(ByVal text As String) As Object
+        Using connection As New SqliteConnection("Data Source=bratavo.ddb")
+            connection.Open()
+            Return New SqliteCommand(text, connection).ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Runs the action, answers the first window it opens modally (a message box with OK, a file
+    ''' dialog with the given button) and returns the message box's text, or Nothing if none opened.
+    ''' </summary>
+    Public Function Answer(ByVal action As Action, Optional ByVal buttonText As String = Nothing) As String
+        Dim text As String = Nothing
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   Dim box As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal)
+                                   If box Is Nothing Then Return
+                                   timer.Stop()
+                                   Dim field As FieldInfo = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                   If field IsNot Nothing Then
+                                       text = CStr(field.GetValue(box))
+                                       box.DialogResult = DialogResult.OK
+                                   Else
+                                       Find(Of Button)(box, buttonText).PerformClick()
+                                   End If
+                               End Sub
+        timer.Start()
+        action()
+        timer.Stop()
+        Return text
+    End Function
+
+    ''' <summary>The control of that type and text (ampersands aside) anywhere inside the parent.</summary>
+    Public Function Find(Of T As Control)(ByVal parent As Control, ByVal text As String) As T
+        For Each child As Control In parent.Controls
+            If TypeOf child Is T AndAlso child.Text.Replace("&", "") = text Then Return CType(child, T)
+            Dim found As T = Find(Of T)(child, text)
+            If found IsNot Nothing Then Return found
+        Next
+        Return Nothing
+    End Function
+End Module
