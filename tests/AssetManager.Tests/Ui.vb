@@ -10,9 +10,16 @@ Imports Mono.Data.Sqlite
 ''' are new, in a new current folder that holds a database made from bratavo.sql and auto.db.
 ''' </summary>
 Module Ui
+    ''' <summary>The program's default forms on this thread, as My.Forms gives them to Form1.</summary>
+    Public ReadOnly Property App As Asset_Manager.My.MyProject.MyForms
+        Get
+            Return Asset_Manager.My.MyProject.Forms
+        End Get
+    End Property
+
     Public ReadOnly Property Main As Asset_Manager.Form1
         Get
-            Return Asset_Manager.My.MyProject.Forms.Form1
+            Return App.Form1
         End Get
     End Property
 
@@ -50,20 +57,27 @@ Module Ui
         End Using
     End Function
 
+    ''' <summary>File → Login with these, OK; returns the message it gave, or Nothing.</summary>
+    Public Function LogIn(ByVal user As String, ByVal password As String) As String
+        Main.ToolStripMenuItem4.PerformClick()
+        App.LoginBox.UsernameTextBox.Text = user
+        App.LoginBox.PasswordTextBox.Text = password
+        Return Answer(Sub() App.LoginBox.OK.PerformClick())
+    End Function
+
     ''' <summary>
-    ''' Runs the action, answers the first window it opens modally (a message box with OK, a file
-    ''' dialog with the given button) and returns the message box's text, or Nothing if none opened.
+    ''' Runs the action, answering each window it opens modally: a message box with OK, a file dialog
+    ''' with the named button. Returns the message boxes' texts, one a line, or Nothing if none opened.
     ''' </summary>
     Public Function Answer(ByVal action As Action, Optional ByVal buttonText As String = Nothing) As String
-        Dim text As String = Nothing
+        Dim texts As New List(Of String)
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
-                                   Dim box As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal)
+                                   Dim box As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.DialogResult = DialogResult.None)
                                    If box Is Nothing Then Return
-                                   timer.Stop()
                                    Dim field As FieldInfo = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                    If field IsNot Nothing Then
-                                       text = CStr(field.GetValue(box))
+                                       texts.Add(CStr(field.GetValue(box)))
                                        box.DialogResult = DialogResult.OK
                                    Else
                                        Find(Of Button)(box, buttonText).PerformClick()
@@ -72,7 +86,7 @@ Module Ui
         timer.Start()
         action()
         timer.Stop()
-        Return text
+        Return If(texts.Count = 0, Nothing, String.Join(vbLf, texts))
     End Function
 
     ''' <summary>The control of that type and text (ampersands aside) anywhere inside the parent.</summary>
@@ -83,5 +97,10 @@ Module Ui
             If found IsNot Nothing Then Return found
         Next
         Return Nothing
+    End Function
+
+    ''' <summary>Each row of the grid as its cells' values joined by "|".</summary>
+    Public Function Cells(ByVal grid As DataGridView) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))).ToArray()
     End Function
 End Module

@@ -1,0 +1,66 @@
+Public Class EntryTests
+    <Fact>
+    Public Sub AddLabProposesTheNextCodeAndStoresTheNameUpperCased()
+        Run(Sub()
+                LogIn("admin", "admin")
+                Main.ToolStripMenuItem9.PerformClick()
+                Dim window = App.LabDetails
+                Assert.Equal("LAB - 01", window.LabCode.Text)
+                window.LabName.Text = "physics"
+                window.LabDisc.Text = "first floor"
+                window.Button1.PerformClick()
+                Assert.Equal("LAB - 02", window.LabCode.Text)
+                Main.ToolStripMenuItem10.PerformClick()
+                Assert.Equal({"LAB - 01|PHYSICS|first floor"}, Cells(App.View_labs.DataGridView1))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AddProductStoresItWithEmptyStockAndNotWorkingRows()
+        Run(Sub()
+                LogIn("admin", "admin")
+                Main.ToolStripMenuItem8.PerformClick()
+                App.productdetails.proname.Text = "pc"
+                App.productdetails.proDis.Text = "desktop"
+                Assert.StartsWith("New Product Added Successfully", Answer(Sub() App.productdetails.Button1.PerformClick()))
+                Assert.Equal(0L, Sql("select Quantity from Stock where Product = 'PC'"))
+                Assert.Equal(0L, Sql("select Quantity from NotWorking where Product = 'PC'"))
+                Main.ProductsToolStripMenuItem.PerformClick()
+                Assert.Equal({"PC|desktop"}, Cells(App.View_Products.DataGridView1))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AddSoftwareOfAnAddedTypeListsItInViewSoftwares()
+        Run(Sub()
+                LogIn("admin", "admin")
+                Main.SoftwareTypeToolStripMenuItem.PerformClick()
+                App.sType.SofType.Text = "OS"
+                App.sType.sofDis.Text = "operating systems"
+                App.sType.Button1.PerformClick()
+                Main.ToolStripMenuItem5.PerformClick()
+                Dim window = App.SoftwareDetalis
+                Assert.Equal("OS", window.SoftType.Text)
+                window.SoftName.Text = "Linux"
+                window.NoDisk.Value = 1
+                window.NoCopies.Value = 10
+                Assert.Equal("Software Added Successfully", Answer(Sub() window.Button1.PerformClick()))
+                Main.SoftwaresToolStripMenuItem.PerformClick()
+                Assert.Equal({"Linux|OS|1|10"}, Cells(App.View_Softwares.DataGridView1))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AddRentalVendorListsItInViewVendors()
+        Run(Sub()
+                LogIn("admin", "admin")
+                Main.VendorToolStripMenuItem.PerformClick()
+                App.VendorDetails.venName.Text = "acme"
+                App.VendorDetails.venCon.Text = "12345"
+                App.VendorDetails.venAddr.Text = "main road"
+                App.VendorDetails.Button1.PerformClick()
+                Main.VendorsToolStripMenuItem.PerformClick()
+                Assert.Equal({"ACME|12345|main road"}, Cells(App.View_vendors.DataGridView1))
+            End Sub)
+    End Sub
+End Class
