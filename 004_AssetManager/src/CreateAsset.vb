@@ -71,16 +71,17 @@ Public Class CreateAsset
         com.Connection = con
         adap.SelectCommand = com
         adap.Fill(ds, "LAB")
-        labName.DataSource = ds.Tables("LAB")
         ' The display columns are chosen by position: the second column of labdetails and the
-        ' first of product.
+        ' first of product. They are set before the data sources, so the SelectedIndexChanged
+        ' that binding raises already reads the names.
         labName.DisplayMember = ds.Tables("LAB").Columns(1).Caption
-        proname.DataSource = ds.Tables("PRO")
+        labName.DataSource = ds.Tables("LAB")
         proname.DisplayMember = ds.Tables("PRO").Columns(0).Caption
+        proname.DataSource = ds.Tables("PRO")
         If labName.Items.Count = 0 Then
             labName.SelectedIndex = -1
         Else
-            proname.SelectedIndex = 0
+            labName.SelectedIndex = 0
         End If
 
         If proname.Items.Count = 0 Then

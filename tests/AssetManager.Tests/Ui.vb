@@ -31,13 +31,17 @@ Module Ui
         Directory.SetCurrentDirectory(folder)
         Sql(File.ReadAllText(Path.Combine(here, "bratavo.sql")))
         Dim failure As Exception = Nothing
+        ' An exception in a window's handler goes to ThreadException, not to the test: it fails the test too.
+        Dim onError As ThreadExceptionEventHandler = Sub(sender, e) failure = If(failure, e.Exception)
         Dim thread As New Thread(Sub()
+                                     AddHandler Application.ThreadException, onError
                                      Try
                                          Main.Show()
                                          test()
                                      Catch ex As Exception
-                                         failure = ex
+                                         failure = If(failure, ex)
                                      Finally
+                                         RemoveHandler Application.ThreadException, onError
                                          For Each form As Form In Application.OpenForms.Cast(Of Form).ToList()
                                              form.Dispose()
                                          Next

@@ -1,0 +1,43 @@
+Public Class AssetTests
+    <Fact>
+    Public Sub CreateAssetProposesCodesStoresAndCountsOn()
+        Run(Sub()
+                Sql("insert into product values('PC', 'desktop'); insert into LabDetails values('LAB - 01', 'PHYSICS', 'first floor')")
+                LogIn("admin", "admin")
+                Main.CreateNewAssetToolStripMenuItem.PerformClick()
+                Dim window = App.CreateAsset
+                Assert.Equal("PC-01", window.AsSrno.Text)
+                window.labName.SelectedIndex = -1
+                window.labName.SelectedIndex = 0
+                Assert.Equal("PHYSICS-PC-01", window.AsName.Text)
+                Assert.Equal("Asset Added Successfully", Answer(Sub() window.Button1.PerformClick()))
+                Assert.Equal("PC-02", window.AsSrno.Text)
+                Main.AssetsToolStripMenuItem.PerformClick()
+                Assert.Equal({"PC|PC-01|PHYSICS|PHYSICS-PC-01"}, Cells(App.View_Asset.DataGridView1))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BlankAssetNameIsMarkedAndNothingStored()
+        Run(Sub()
+                Sql("insert into product values('PC', 'desktop'); insert into LabDetails values('LAB - 01', 'PHYSICS', 'first floor')")
+                LogIn("admin", "admin")
+                Main.CreateNewAssetToolStripMenuItem.PerformClick()
+                Dim window = App.CreateAsset
+                window.AsName.Text = ""
+                Assert.Null(Answer(Sub() window.Button1.PerformClick()))
+                Assert.Equal("Cannot Keep Asset Name Blank", window.ErrorProvider1.GetError(window.AsName))
+                Assert.Equal(0L, Sql("select count(*) from Asset"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WithNoProductsItSaysSoAndDisablesAddAsset()
+        Run(Sub()
+                Sql("insert into LabDetails values('LAB - 01', 'PHYSICS', 'first floor')")
+                LogIn("admin", "admin")
+                Assert.Equal("No Products In Products Table Cannot Add Asset", Answer(Sub() Main.CreateNewAssetToolStripMenuItem.PerformClick()))
+                Assert.False(App.CreateAsset.Button1.Enabled)
+            End Sub)
+    End Sub
+End Class
