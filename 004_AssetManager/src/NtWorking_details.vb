@@ -6,6 +6,8 @@ Public Class NtWorking_details
     End Sub
 
     Private Sub UpdateNotWorking(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' The grid leaves an edited row pending until the row is left: end its edit first.
+        Me.NotWorkingBindingSource.EndEdit()
         If Me.BrataVoDataSet7.HasChanges = True Then
             Me.NotWorkingTableAdapter.Update(Me.BrataVoDataSet7.NotWorking)
             MsgBox("Updated Successfully")

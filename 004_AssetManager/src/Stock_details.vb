@@ -6,6 +6,8 @@ Public Class Stock_details
     End Sub
 
     Private Sub UpdateStock(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' The grid leaves an edited row pending until the row is left: end its edit first.
+        Me.StockBindingSource.EndEdit()
         If Me.BrataVoDataSet6.HasChanges = True Then
             Me.StockTableAdapter.Update(Me.BrataVoDataSet6.Stock)
             MsgBox("Updated Successfully")

@@ -7,6 +7,8 @@ Public Class View_Computers
 
     Private Sub GenComputers(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
+        ' The grid leaves an edited row pending until the row is left: end its edit first.
+        Me.ComputerDetBindingSource.EndEdit()
         If Me.BrataVoDataSet4.HasChanges = True Then
             Me.ComputerDetTableAdapter.Update(Me.BrataVoDataSet4.ComputerDet)
             MsgBox("Updated Successfully")
