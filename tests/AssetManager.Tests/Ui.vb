@@ -107,4 +107,9 @@ Module Ui
     Public Function Cells(ByVal grid As DataGridView) As String()
         Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))).ToArray()
     End Function
+
+    ''' <summary>The window, menu entry or control of that name, as My.Forms or the designer declares it.</summary>
+    Public Function Member(Of T)(ByVal owner As Object, ByVal name As String) As T
+        Return CType(owner.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(owner), T)
+    End Function
 End Module
