@@ -75,12 +75,14 @@ Module Ui
     ''' </summary>
     Public Function Answer(ByVal action As Action, Optional ByVal buttonText As String = Nothing) As String
         Dim texts As New List(Of String)
+        Dim answered As New HashSet(Of Form)
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
-                                   Dim box As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.DialogResult = DialogResult.None)
+                                   Dim box As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not answered.Contains(f))
                                    If box Is Nothing Then Return
                                    Dim field As FieldInfo = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                    If field IsNot Nothing Then
+                                       answered.Add(box)
                                        texts.Add(CStr(field.GetValue(box)))
                                        box.DialogResult = DialogResult.OK
                                    Else
