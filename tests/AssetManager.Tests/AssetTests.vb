@@ -40,4 +40,22 @@ Public Class AssetTests
                 Assert.False(App.CreateAsset.Button1.Enabled)
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub AddNewLinkOpensAddProductAndReturns()
+        Run(Sub()
+                Sql("insert into LabDetails values('LAB - 01', 'PHYSICS', 'first floor')")
+                LogIn("admin", "admin")
+                Answer(Sub() Main.CreateNewAssetToolStripMenuItem.PerformClick())
+                Dim link = App.CreateAsset.LinkLabel1
+                link.GetType().GetMethod("OnLinkClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+                Assert.False(App.CreateAsset.Visible)
+                App.productdetails.proname.Text = "pc"
+                App.productdetails.proDis.Text = "desktop"
+                Answer(Sub() App.productdetails.Button1.PerformClick())
+                App.productdetails.Button2.PerformClick()
+                Assert.True(App.CreateAsset.Visible)
+                Assert.Equal("PC-01", App.CreateAsset.AsSrno.Text)
+            End Sub)
+    End Sub
 End Class

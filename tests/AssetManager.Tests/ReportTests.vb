@@ -32,4 +32,17 @@ Public Class ReportTests
                 Assert.Equal(row.Replace("|", vbTab), File.ReadAllLines(written)(1))
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ViewComputersGeneratesTheAllComputersReport()
+        Run(Sub()
+                Sql("insert into ComputerDet values('TELVOMEX-01', 'Physics 1', 'PHYSICS', '1 GB', '80 GB', 'Intel Core i3', 1, 0, 0, 'Owned', 'N.A')")
+                LogIn("admin", "admin")
+                Main.ComputersToolStripMenuItem.PerformClick()
+                App.View_Computers.Button2.PerformClick()
+                Assert.Same(Main, App.AllCom.MdiParent)
+                Assert.Equal(FormWindowState.Maximized, App.AllCom.WindowState)
+                Assert.Equal(1, App.AllCom.CrystalReportViewer1.Rows.Count)
+            End Sub)
+    End Sub
 End Class
