@@ -11,9 +11,6 @@ Namespace Global.System.Data.OleDb
         Friend ReadOnly Inner As New SqliteConnection
         Private oleDbConnectionString As String
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(ByVal connectionString As String)
             Me.ConnectionString = connectionString
         End Sub

@@ -5,12 +5,5 @@ Imports System.Data.Common
 Namespace Global.System.Data.OleDb
     Public Class OleDbDataAdapter
         Inherits DbDataAdapter
-
-        Public Sub New()
-        End Sub
-
-        Public Sub New(ByVal selectCommand As OleDbCommand)
-            Me.SelectCommand = selectCommand
-        End Sub
     End Class
 End Namespace
