@@ -6,6 +6,8 @@ Namespace Windows.Forms
         Inherits System.Windows.Forms.DataGridView
 
         Public Property ActiveViewIndex As Integer
+        ' Kept apart from the grid's own AutoSize, which under Mono resizes the docked grid on every paint.
+        Public Shadows Property AutoSize As Boolean
         Public Property DisplayGroupTree As Boolean
         Public Property SelectionFormula As String
         Public Property ShowExportButton As Boolean
