@@ -18,7 +18,7 @@ Public Class AssetTests
     End Sub
 
     <Fact>
-    Public Sub BlankAssetNameIsMarkedAndNothingStored()
+    Public Sub BlankAssetNameIsMarkedAndNothingStoredUntilFilled()
         Run(Sub()
                 Sql("insert into product values('PC', 'desktop'); insert into LabDetails values('LAB - 01', 'PHYSICS', 'first floor')")
                 LogIn("admin", "admin")
@@ -28,6 +28,9 @@ Public Class AssetTests
                 Assert.Null(Answer(Sub() window.Button1.PerformClick()))
                 Assert.Equal("Cannot Keep Asset Name Blank", window.ErrorProvider1.GetError(window.AsName))
                 Assert.Equal(0L, Sql("select count(*) from Asset"))
+                window.AsName.Text = "PHYSICS-PC-01"
+                Assert.Equal("Asset Added Successfully", Answer(Sub() window.Button1.PerformClick()))
+                Assert.Equal("", window.ErrorProvider1.GetError(window.AsName))
             End Sub)
     End Sub
 

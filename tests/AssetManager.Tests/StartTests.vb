@@ -7,4 +7,14 @@ Public Class StartTests
                 Assert.Equal({"&File"}, enabled)
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ExitClosesTheProgramsWindows()
+        Run(Sub()
+                LogIn("admin", "admin")
+                Main.ToolStripMenuItem9.PerformClick()
+                Main.ExitToolStripMenuItem.PerformClick()
+                Assert.Empty(Application.OpenForms)
+            End Sub)
+    End Sub
 End Class
