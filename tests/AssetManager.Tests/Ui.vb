@@ -50,6 +50,8 @@ Module Ui
         thread.SetApartmentState(ApartmentState.STA)
         thread.Start()
         thread.Join()
+        Directory.SetCurrentDirectory(here)
+        Directory.Delete(folder, True)
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
