@@ -49,9 +49,9 @@ Public Class CreateAsset
         If ds.Tables("SER").Rows.Count = 0 Then
             AsSrno.Text = proname.Text & "-01"
         Else
-            ' The count of existing assets for this product gives the next suffix; + binds tighter
-            ' than &, so two existing rows for product "PC" give "PC-03".
-            AsSrno.Text = proname.Text & "-0" & ds.Tables("SER").Rows.Count + 1
+            ' The count of existing assets for this product gives the next suffix in two digits, so
+            ' two existing rows for product "PC" give "PC-03".
+            AsSrno.Text = proname.Text & "-" & Format(ds.Tables("SER").Rows.Count + 1, "00")
         End If
     End Sub
 
@@ -155,7 +155,7 @@ Public Class CreateAsset
             ' With no matching rows, lab "L1" and product "PC" give "L1-PC-01".
             AsName.Text = labName.Text & "-" & proname.Text & "-01"
         Else
-            AsName.Text = labName.Text & "-" & proname.Text & "-0" & ds.Tables("ASNAME").Rows.Count + 1
+            AsName.Text = labName.Text & "-" & proname.Text & "-" & Format(ds.Tables("ASNAME").Rows.Count + 1, "00")
         End If
     End Sub
 

@@ -48,9 +48,8 @@ Public Class LabDetails
         If ds.Tables("LABS").Rows.Count = 0 Then
             LabCode.Text = "LAB - 01"
         Else
-            ' & binds looser than +, so the count is incremented first: with 4 rows the proposed
-            ' code is "LAB - 05".
-            LabCode.Text = "LAB - 0" & ds.Tables("LABS").Rows.Count + 1
+            ' The next number in two digits: with 4 rows the proposed code is "LAB - 05".
+            LabCode.Text = "LAB - " & Format(ds.Tables("LABS").Rows.Count + 1, "00")
         End If
     End Sub
 

@@ -30,9 +30,8 @@ Public Class ComputerAdd
         If ds.Tables("COM").Rows.Count = 0 Then
             PcId.Text = "TELVOMEX-01"
         Else
-            ' The "0" is fixed text, so 5 existing rows give "TELVOMEX-06" and 10 rows give
-            ' "TELVOMEX-011".
-            PcId.Text = "TELVOMEX-0" & ds.Tables("COM").Rows.Count + 1
+            ' The next number in two digits, so 5 existing rows give "TELVOMEX-06".
+            PcId.Text = "TELVOMEX-" & Format(ds.Tables("COM").Rows.Count + 1, "00")
         End If
     End Sub
     Public Sub GetVendor()
@@ -58,12 +57,12 @@ Public Class ComputerAdd
         ' The comparison is case-sensitive. Any other value leaves typ empty, so chError(typ)
         ' blocks saving.
         If Type = "Rental" Then
-            Me.Text &= " Rental Computer"
+            Me.Text = "Add New Rental Computer"
             typ.Text = Type
             GetVendor()
             venD.Visible = True
         ElseIf Type = "Owned" Then
-            Me.Text &= " Owned Computer"
+            Me.Text = "Add New Owned Computer"
             typ.Text = Type
             venD.Visible = False
         End If
@@ -71,11 +70,15 @@ Public Class ComputerAdd
         ' auto.db is opened relative to the current directory, and StreamReader throws if it is
         ' missing.
         Dim rd As New System.IO.StreamReader("auto.db")
+        Dim names As New AutoCompleteStringCollection
         Do
             str = rd.ReadLine
-            prolist.AutoCompleteCustomSource.Add(str)
+            names.Add(str)
         Loop Until rd.EndOfStream
         rd.Dispose()
+        prolist.AutoCompleteCustomSource = names
+        oth.Text = ""
+        HDoth.Text = ""
         ComName.Text = ""
         prolist.Text = ""
         Ramc.SelectedIndex = -1

@@ -14,6 +14,14 @@ Public Class AssetTests
                 Assert.Equal("PC-02", window.AsSrno.Text)
                 Main.AssetsToolStripMenuItem.PerformClick()
                 Assert.Equal({"PC|PC-01|PHYSICS|PHYSICS-PC-01"}, Cells(App.View_Asset.DataGridView1))
+                ' With nine assets of PC in PHYSICS both numbers keep two digits.
+                Sql(String.Concat(Enumerable.Range(2, 8).Select(Function(i) $"insert into Asset values('PC', 'PC-0{i}', 'PHYSICS', '');")))
+                window.proname.SelectedIndex = -1
+                window.proname.SelectedIndex = 0
+                Assert.Equal("PC-10", window.AsSrno.Text)
+                window.labName.SelectedIndex = -1
+                window.labName.SelectedIndex = 0
+                Assert.Equal("PHYSICS-PC-10", window.AsName.Text)
             End Sub)
     End Sub
 

@@ -44,11 +44,31 @@ Public Class ComputerTests
     End Sub
 
     <Fact>
-    Public Sub OwnedComputerIsStoredWithoutAVendor()
+    Public Sub OwnedComputersAreStoredWithoutAVendorOtherSizesFirst()
         Run(Sub()
+                Sql(String.Concat(Enumerable.Range(1, 7).Select(Function(i) $"insert into ComputerDet (PCID) values('TELVOMEX-0{i}');")))
                 Dim window = Opened(Main.OwnedToolStripMenuItem)
+                Assert.Equal("TELVOMEX-08", window.PcId.Text)
+                window.Ramc.SelectedItem = "Other"
+                window.oth.Text = "4 GB"
+                window.hddc.SelectedItem = "Other"
+                window.HDoth.Text = "160 GB"
                 Assert.Equal("Computer Added Successfully", Answer(Sub() window.Button1.PerformClick()))
-                Assert.Equal("TELVOMEX-01|Physics 1|PHYSICS|1 GB|80 GB|Intel Core i3|1|0|0|Owned|N.A", Sql(Stored))
+                Assert.Equal("TELVOMEX-08|Physics 1|PHYSICS|4 GB|160 GB|Intel Core i3|1|0|0|Owned|N.A", Sql(Stored & " where PCID = 'TELVOMEX-08'"))
+                ' The next computer, in the same window, can take listed sizes again.
+                Assert.True(window.Ramc.Enabled And window.hddc.Enabled)
+                window.ComName.Text = "Physics 2"
+                window.LabName.SelectedIndex = 0
+                window.Ramc.SelectedItem = "2 GB"
+                window.hddc.SelectedItem = "80 GB"
+                window.prolist.Text = "AMD"
+                window.cdRom.SelectedItem = "No"
+                window.dvdrom.SelectedItem = "No"
+                window.fDriv.SelectedItem = "No"
+                Assert.Equal("Computer Added Successfully", Answer(Sub() window.Button1.PerformClick()))
+                Assert.Equal("TELVOMEX-09|Physics 2|PHYSICS|2 GB|80 GB|AMD|0|0|0|Owned|N.A", Sql(Stored & " where PCID = 'TELVOMEX-09'"))
+                Assert.Equal("TELVOMEX-10", window.PcId.Text)
+                Assert.Equal("Add New Owned Computer", window.Text)
             End Sub)
     End Sub
 

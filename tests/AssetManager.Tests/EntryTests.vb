@@ -12,6 +12,11 @@ Public Class EntryTests
                 Assert.Equal("LAB - 02", window.LabCode.Text)
                 Main.ToolStripMenuItem10.PerformClick()
                 Assert.Equal({"LAB - 01|PHYSICS|first floor"}, Cells(App.View_labs.DataGridView1))
+                ' Past nine the number keeps two digits.
+                Sql(String.Concat(Enumerable.Range(3, 7).Select(Function(i) $"insert into LabDetails values('LAB - 0{i}', 'L{i}', '');")))
+                window.LabName.Text = "chemistry"
+                window.Button1.PerformClick()
+                Assert.Equal("LAB - 10", window.LabCode.Text)
             End Sub)
     End Sub
 
