@@ -27,7 +27,7 @@ Namespace Windows.Forms
             End Get
             Set(ByVal value As Object)
                 report = value
-                DataSource = report.Data.Tables(0)
+                DataSource = report.Rows()
             End Set
         End Property
 

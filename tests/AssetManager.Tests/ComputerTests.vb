@@ -7,7 +7,11 @@ Public Class ComputerTests
         Sql("insert into LabDetails values('LAB - 01', 'PHYSICS', 'first floor')")
         LogIn("admin", "admin")
         menu.PerformClick()
-        Dim window = App.ComputerAdd
+        Return Filled(App.ComputerAdd)
+    End Function
+
+    ''' <summary>Fills for one computer every field of the window, which each load clears.</summary>
+    Private Shared Function Filled(ByVal window As Asset_Manager.ComputerAdd) As Asset_Manager.ComputerAdd
         window.ComName.Text = "Physics 1"
         window.LabName.SelectedIndex = 0
         window.Ramc.SelectedItem = "1 GB"
@@ -57,16 +61,8 @@ Public Class ComputerTests
                 Assert.Equal("TELVOMEX-08|Physics 1|PHYSICS|4 GB|160 GB|Intel Core i3|1|0|0|Owned|N.A", Sql(Stored & " where PCID = 'TELVOMEX-08'"))
                 ' The next computer, in the same window, can take listed sizes again.
                 Assert.True(window.Ramc.Enabled And window.hddc.Enabled)
-                window.ComName.Text = "Physics 2"
-                window.LabName.SelectedIndex = 0
-                window.Ramc.SelectedItem = "2 GB"
-                window.hddc.SelectedItem = "80 GB"
-                window.prolist.Text = "AMD"
-                window.cdRom.SelectedItem = "No"
-                window.dvdrom.SelectedItem = "No"
-                window.fDriv.SelectedItem = "No"
-                Assert.Equal("Computer Added Successfully", Answer(Sub() window.Button1.PerformClick()))
-                Assert.Equal("TELVOMEX-09|Physics 2|PHYSICS|2 GB|80 GB|AMD|0|0|0|Owned|N.A", Sql(Stored & " where PCID = 'TELVOMEX-09'"))
+                Assert.Equal("Computer Added Successfully", Answer(Sub() Filled(window).Button1.PerformClick()))
+                Assert.Equal("TELVOMEX-09|Physics 1|PHYSICS|1 GB|80 GB|Intel Core i3|1|0|0|Owned|N.A", Sql(Stored & " where PCID = 'TELVOMEX-09'"))
                 Assert.Equal("TELVOMEX-10", window.PcId.Text)
                 Assert.Equal("Add New Owned Computer", window.Text)
             End Sub)
