@@ -38,6 +38,7 @@ Public Class CreateAsset
             proname.SelectedIndex = -1
             proname.SelectedIndex = 0
         Catch ex As Exception
+            My.Application.Log.WriteException(ex)
             MsgBox("Some Error Occurred " & vbCrLf & " Please Check Application Log", MsgBoxStyle.Critical, "ERROR")
         Finally
             con.Close()
@@ -53,6 +54,8 @@ Public Class CreateAsset
             ' two existing rows for product "PC" give "PC-03".
             AsSrno.Text = proname.Text & "-" & Format(ds.Tables("SER").Rows.Count + 1, "00")
         End If
+        ' Once a lab has named the asset, another product names it anew.
+        If AsName.Text <> "" Then labName_SelectedIndexChanged(sender, e)
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked

@@ -157,6 +157,7 @@ Public Class Form1
 
     Private Sub StockToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StockToolStripMenuItem.Click
         Stock_details.MdiParent = Me
+        Stock_details.DataGridView1.ReadOnly = False
         Stock_details.Show()
     End Sub
 
@@ -202,6 +203,7 @@ Public Class Form1
 
     Private Sub NotWorkingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotWorkingToolStripMenuItem.Click
         NtWorking_details.MdiParent = Me
+        NtWorking_details.DataGridView1.ReadOnly = False
         NtWorking_details.Show()
     End Sub
 

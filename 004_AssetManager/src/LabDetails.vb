@@ -22,7 +22,8 @@ Public Class LabDetails
             com.ExecuteNonQuery()
             con.Close()
         Catch ex As Exception
-
+            My.Application.Log.WriteException(ex)
+            MsgBox("Some Error Occurred " & vbCrLf & " Please Check Application Log", MsgBoxStyle.Critical, "ERROR")
         Finally
             con.Close()
             com.Parameters.Clear()

@@ -15,9 +15,12 @@ Public Class SoftwareDetalis
         com.Parameters.AddWithValue("?", CInt(NoDisk.Value))
         com.Parameters.AddWithValue("?", CInt(NoCopies.Value))
         com.Connection = con
-        con.Open()
-        com.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            com.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         MsgBox("Software Added Successfully", MsgBoxStyle.OkOnly, "Added Successfully")
     End Sub
 

@@ -15,9 +15,12 @@ Public Class VendorDetails
         com.Parameters.AddWithValue("?", venCon.Text)
         com.Parameters.AddWithValue("?", venAddr.Text)
         com.Connection = con
-        con.Open()
-        com.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            com.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

@@ -211,18 +211,21 @@ Public Class ComputerAdd
             com.Parameters.AddWithValue("?", typ.Text)
             com.Parameters.AddWithValue("?", vens)
             com.Connection = con
-            con.Open()
-            com.ExecuteNonQuery()
-            com.Parameters.Clear()
-            MsgBox("Computer Added Successfully")
-            ' Opened in append mode, so the processor name is added again on every save, even when
-            ' it is already listed.
-            st = New System.IO.StreamWriter("auto.db", True)
-            st.WriteLine(prolist.Text)
-            st.Close()
-            st.Dispose()
-            ComputerAdd_Load(sender, e)
-            con.Close()
+            Try
+                con.Open()
+                com.ExecuteNonQuery()
+                com.Parameters.Clear()
+                MsgBox("Computer Added Successfully")
+                ' Opened in append mode, so the processor name is added again on every save, even when
+                ' it is already listed.
+                st = New System.IO.StreamWriter("auto.db", True)
+                st.WriteLine(prolist.Text)
+                st.Close()
+                st.Dispose()
+                ComputerAdd_Load(sender, e)
+            Finally
+                con.Close()
+            End Try
         End If
     End Sub
     ''' <summary>
@@ -240,7 +243,7 @@ Public Class ComputerAdd
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         MsgBox("No Vendor Found In Database " & vbCrLf & "To Add A Rental Machine You Need A Vendor" & vbCrLf & "To Add a Vendor Go to " & vbCrLf & "Organisation Details --> Add New Rental Vendor", MsgBoxStyle.Information, "Error Adding Rental Computer")
-        Me.Close()
+        Me.Invoke(New MethodInvoker(AddressOf Me.Close))
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

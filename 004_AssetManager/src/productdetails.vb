@@ -18,7 +18,6 @@ Public Class productdetails
             com.Connection = con
             con.Open()
             com.ExecuteNonQuery()
-            MsgBox("New Product Added Successfully" + vbCrLf + "To Maintain Stock Goto Asset Management --> Stock", , "Added New Product")
             con.Close()
             ' Stock and NotWorking rows reuse the uppercased product name. Each insert commits
             ' separately, so a failure here keeps the earlier rows.
@@ -34,10 +33,12 @@ Public Class productdetails
             con.Open()
             com.ExecuteNonQuery()
             con.Close()
+            MsgBox("New Product Added Successfully" + vbCrLf + "To Maintain Stock Goto Asset Management --> Stock", , "Added New Product")
 
         Catch ex As Exception
             ' Closing an already closed connection does nothing, whichever step failed.
             con.Close()
+            My.Application.Log.WriteException(ex)
             MsgBox("Some Error Occured While Adding Records in The Database" + vbCrLf + "Please Check The Application Log", MsgBoxStyle.Critical, "Error In Application")
         End Try
     End Sub

@@ -2,7 +2,7 @@ Public Class AssetTests
     <Fact>
     Public Sub CreateAssetProposesCodesStoresAndCountsOn()
         Run(Sub()
-                Sql("insert into product values('PC', 'desktop'); insert into LabDetails values('LAB - 01', 'PHYSICS', 'first floor')")
+                Sql("insert into product values('PC', 'desktop'); insert into product values('UPS', 'power'); insert into LabDetails values('LAB - 01', 'PHYSICS', 'first floor')")
                 LogIn("admin", "admin")
                 Main.CreateNewAssetToolStripMenuItem.PerformClick()
                 Dim window = App.CreateAsset
@@ -22,6 +22,10 @@ Public Class AssetTests
                 window.labName.SelectedIndex = -1
                 window.labName.SelectedIndex = 0
                 Assert.Equal("PHYSICS-PC-10", window.AsName.Text)
+                ' Another product, once the lab has named the asset, names it anew.
+                window.proname.SelectedIndex = 1
+                Assert.Equal("UPS-01", window.AsSrno.Text)
+                Assert.Equal("PHYSICS-UPS-01", window.AsName.Text)
             End Sub)
     End Sub
 

@@ -17,6 +17,11 @@ Public Class EntryTests
                 window.LabName.Text = "chemistry"
                 window.Button1.PerformClick()
                 Assert.Equal("LAB - 10", window.LabCode.Text)
+                ' A code that another user took meanwhile is refused aloud, and the next one proposed.
+                Sql("insert into LabDetails values('LAB - 10', 'BIOLOGY', '')")
+                window.LabName.Text = "biology"
+                Assert.StartsWith("Some Error Occurred", Answer(Sub() window.Button1.PerformClick()))
+                Assert.Equal("LAB - 11", window.LabCode.Text)
             End Sub)
     End Sub
 
@@ -66,6 +71,34 @@ Public Class EntryTests
                 App.VendorDetails.Button1.PerformClick()
                 Main.VendorsToolStripMenuItem.PerformClick()
                 Assert.Equal({"ACME|12345|main road"}, Cells(App.View_vendors.DataGridView1))
+            End Sub)
+    End Sub
+
+    ''' <summary>The menu entry, its window and the table that its Add stores into.</summary>
+    Public Shared ReadOnly AddWindows As New TheoryData(Of String, String, String) From {
+        {"VendorToolStripMenuItem", "VendorDetails", "VendorDet"},
+        {"SoftwareTypeToolStripMenuItem", "sType", "Softwaretype"},
+        {"ToolStripMenuItem5", "SoftwareDetalis", "SoftwareDetails"}}
+
+    <Theory, MemberData(NameOf(AddWindows))>
+    Public Sub AnAddThatFailsLeavesTheNextOneWorking(ByVal menu As String, ByVal window As String, ByVal table As String)
+        Run(Sub()
+                Sql("insert into Softwaretype values('OS', 'operating systems')")
+                LogIn("admin", "admin")
+                Member(Of ToolStripMenuItem)(Main, menu).PerformClick()
+                Dim form = Member(Of Form)(App, window)
+                For Each box In form.Controls.OfType(Of TextBox)()
+                    box.Text = "x"
+                Next
+                Dim add = Member(Of Button)(form, "Button1")
+                Dim stored = CLng(Sql("select count(*) from " & table))
+                ' With its file gone, SQLite opens a new empty database, where the insert fails.
+                IO.File.Move("bratavo.ddb", "kept.ddb")
+                Assert.ThrowsAny(Of Exception)(Sub() add.PerformClick())
+                IO.File.Delete("bratavo.ddb")
+                IO.File.Move("kept.ddb", "bratavo.ddb")
+                Answer(Sub() add.PerformClick())
+                Assert.Equal(stored + 1, Sql("select count(*) from " & table))
             End Sub)
     End Sub
 End Class

@@ -29,13 +29,15 @@ Public Class StockTests
     End Sub
 
     <Theory, MemberData(NameOf(Windows))>
-    Public Sub ViewMenuShowsTheGridReadOnly(ByVal menu As String, ByVal viewMenu As String, ByVal window As String, ByVal table As String)
+    Public Sub ViewMenuShowsTheGridReadOnlyUntilTheEditingEntryOpensIt(ByVal menu As String, ByVal viewMenu As String, ByVal window As String, ByVal table As String)
         Run(Sub()
                 Sql("insert into " & table & " values('PC', 3)")
                 LogIn("admin", "admin")
                 Member(Of ToolStripMenuItem)(Main, viewMenu).PerformClick()
                 Assert.Equal({"PC|3"}, Cells(Grid(window)))
                 Assert.True(Grid(window).ReadOnly)
+                Member(Of ToolStripMenuItem)(Main, menu).PerformClick()
+                Assert.False(Grid(window).ReadOnly)
             End Sub)
     End Sub
 End Class
