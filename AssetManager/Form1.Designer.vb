@@ -23,21 +23,21 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LoginToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ChangePasswordToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AssetManagementToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CreateNewAssetToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem8 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AddNewProductToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripMenuItem9 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AddLabToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripMenuItem5 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AddNewSoftwareToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SoftwareTypeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
         Me.AddNewComputerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.TypeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RentalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OwnedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator10 = New System.Windows.Forms.ToolStripSeparator()
         Me.StockToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -49,7 +49,7 @@ Partial Class Form1
         Me.AssetsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ProductsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator8 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripMenuItem10 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LabsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator6 = New System.Windows.Forms.ToolStripSeparator()
         Me.SoftwaresToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator7 = New System.Windows.Forms.ToolStripSeparator()
@@ -57,17 +57,17 @@ Partial Class Form1
         Me.ToolStripSeparator9 = New System.Windows.Forms.ToolStripSeparator()
         Me.VendorsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator12 = New System.Windows.Forms.ToolStripSeparator()
-        Me.StockToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ViewStockToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator13 = New System.Windows.Forms.ToolStripSeparator()
         Me.NotWorkingListToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ViewComputersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RamWiseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HDDViseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LabViseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripMenuItem6 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem7 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RentalComputersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OwnedComputersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator()
         Me.ALLToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ViewSoftwaresToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -77,25 +77,25 @@ Partial Class Form1
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LoginToolStripMenuItem, Me.AssetManagementToolStripMenuItem, Me.OrganisationDetailsToolStripMenuItem, Me.ViewToolStripMenuItem, Me.ReportToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.AssetManagementToolStripMenuItem, Me.OrganisationDetailsToolStripMenuItem, Me.ViewToolStripMenuItem, Me.ReportToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(556, 24)
         Me.MenuStrip1.TabIndex = 0
         Me.MenuStrip1.Text = "MenuStrip1"
         '
+        'FileToolStripMenuItem
+        '
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LoginToolStripMenuItem, Me.ChangePasswordToolStripMenuItem, Me.ExitToolStripMenuItem})
+        Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
+        Me.FileToolStripMenuItem.Size = New System.Drawing.Size(35, 20)
+        Me.FileToolStripMenuItem.Text = "&File"
+        '
         'LoginToolStripMenuItem
         '
-        Me.LoginToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem4, Me.ChangePasswordToolStripMenuItem, Me.ExitToolStripMenuItem})
         Me.LoginToolStripMenuItem.Name = "LoginToolStripMenuItem"
-        Me.LoginToolStripMenuItem.Size = New System.Drawing.Size(35, 20)
-        Me.LoginToolStripMenuItem.Text = "&File"
-        '
-        'ToolStripMenuItem4
-        '
-        Me.ToolStripMenuItem4.Name = "ToolStripMenuItem4"
-        Me.ToolStripMenuItem4.Size = New System.Drawing.Size(171, 22)
-        Me.ToolStripMenuItem4.Text = "&Login"
+        Me.LoginToolStripMenuItem.Size = New System.Drawing.Size(171, 22)
+        Me.LoginToolStripMenuItem.Text = "&Login"
         '
         'ChangePasswordToolStripMenuItem
         '
@@ -111,7 +111,7 @@ Partial Class Form1
         '
         'AssetManagementToolStripMenuItem
         '
-        Me.AssetManagementToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CreateNewAssetToolStripMenuItem, Me.ToolStripMenuItem8, Me.ToolStripSeparator1, Me.ToolStripMenuItem9, Me.ToolStripSeparator5, Me.ToolStripMenuItem5, Me.SoftwareTypeToolStripMenuItem, Me.ToolStripSeparator2, Me.AddNewComputerToolStripMenuItem, Me.ToolStripSeparator10, Me.StockToolStripMenuItem, Me.ToolStripSeparator11, Me.NotWorkingToolStripMenuItem})
+        Me.AssetManagementToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CreateNewAssetToolStripMenuItem, Me.AddNewProductToolStripMenuItem, Me.ToolStripSeparator1, Me.AddLabToolStripMenuItem, Me.ToolStripSeparator5, Me.AddNewSoftwareToolStripMenuItem, Me.SoftwareTypeToolStripMenuItem, Me.ToolStripSeparator2, Me.AddNewComputerToolStripMenuItem, Me.ToolStripSeparator10, Me.StockToolStripMenuItem, Me.ToolStripSeparator11, Me.NotWorkingToolStripMenuItem})
         Me.AssetManagementToolStripMenuItem.Name = "AssetManagementToolStripMenuItem"
         Me.AssetManagementToolStripMenuItem.Size = New System.Drawing.Size(111, 20)
         Me.AssetManagementToolStripMenuItem.Text = "&Asset Management"
@@ -122,33 +122,33 @@ Partial Class Form1
         Me.CreateNewAssetToolStripMenuItem.Size = New System.Drawing.Size(202, 22)
         Me.CreateNewAssetToolStripMenuItem.Text = "&Create New Asset"
         '
-        'ToolStripMenuItem8
+        'AddNewProductToolStripMenuItem
         '
-        Me.ToolStripMenuItem8.Name = "ToolStripMenuItem8"
-        Me.ToolStripMenuItem8.Size = New System.Drawing.Size(202, 22)
-        Me.ToolStripMenuItem8.Text = "&Add New Product"
+        Me.AddNewProductToolStripMenuItem.Name = "AddNewProductToolStripMenuItem"
+        Me.AddNewProductToolStripMenuItem.Size = New System.Drawing.Size(202, 22)
+        Me.AddNewProductToolStripMenuItem.Text = "&Add New Product"
         '
         'ToolStripSeparator1
         '
         Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
         Me.ToolStripSeparator1.Size = New System.Drawing.Size(199, 6)
         '
-        'ToolStripMenuItem9
+        'AddLabToolStripMenuItem
         '
-        Me.ToolStripMenuItem9.Name = "ToolStripMenuItem9"
-        Me.ToolStripMenuItem9.Size = New System.Drawing.Size(202, 22)
-        Me.ToolStripMenuItem9.Text = "&Add Lab"
+        Me.AddLabToolStripMenuItem.Name = "AddLabToolStripMenuItem"
+        Me.AddLabToolStripMenuItem.Size = New System.Drawing.Size(202, 22)
+        Me.AddLabToolStripMenuItem.Text = "&Add Lab"
         '
         'ToolStripSeparator5
         '
         Me.ToolStripSeparator5.Name = "ToolStripSeparator5"
         Me.ToolStripSeparator5.Size = New System.Drawing.Size(199, 6)
         '
-        'ToolStripMenuItem5
+        'AddNewSoftwareToolStripMenuItem
         '
-        Me.ToolStripMenuItem5.Name = "ToolStripMenuItem5"
-        Me.ToolStripMenuItem5.Size = New System.Drawing.Size(202, 22)
-        Me.ToolStripMenuItem5.Text = "&Add New Software"
+        Me.AddNewSoftwareToolStripMenuItem.Name = "AddNewSoftwareToolStripMenuItem"
+        Me.AddNewSoftwareToolStripMenuItem.Size = New System.Drawing.Size(202, 22)
+        Me.AddNewSoftwareToolStripMenuItem.Text = "&Add New Software"
         '
         'SoftwareTypeToolStripMenuItem
         '
@@ -163,16 +163,16 @@ Partial Class Form1
         '
         'AddNewComputerToolStripMenuItem
         '
-        Me.AddNewComputerToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TypeToolStripMenuItem, Me.OwnedToolStripMenuItem})
+        Me.AddNewComputerToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RentalToolStripMenuItem, Me.OwnedToolStripMenuItem})
         Me.AddNewComputerToolStripMenuItem.Name = "AddNewComputerToolStripMenuItem"
         Me.AddNewComputerToolStripMenuItem.Size = New System.Drawing.Size(202, 22)
         Me.AddNewComputerToolStripMenuItem.Text = "Add New &Computer"
         '
-        'TypeToolStripMenuItem
+        'RentalToolStripMenuItem
         '
-        Me.TypeToolStripMenuItem.Name = "TypeToolStripMenuItem"
-        Me.TypeToolStripMenuItem.Size = New System.Drawing.Size(119, 22)
-        Me.TypeToolStripMenuItem.Text = "&Rental"
+        Me.RentalToolStripMenuItem.Name = "RentalToolStripMenuItem"
+        Me.RentalToolStripMenuItem.Size = New System.Drawing.Size(119, 22)
+        Me.RentalToolStripMenuItem.Text = "&Rental"
         '
         'OwnedToolStripMenuItem
         '
@@ -217,7 +217,7 @@ Partial Class Form1
         '
         'ViewToolStripMenuItem
         '
-        Me.ViewToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AssetsToolStripMenuItem, Me.ProductsToolStripMenuItem, Me.ToolStripSeparator8, Me.ToolStripMenuItem10, Me.ToolStripSeparator6, Me.SoftwaresToolStripMenuItem, Me.ToolStripSeparator7, Me.ComputersToolStripMenuItem, Me.ToolStripSeparator9, Me.VendorsToolStripMenuItem, Me.ToolStripSeparator12, Me.StockToolStripMenuItem1, Me.ToolStripSeparator13, Me.NotWorkingListToolStripMenuItem})
+        Me.ViewToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AssetsToolStripMenuItem, Me.ProductsToolStripMenuItem, Me.ToolStripSeparator8, Me.LabsToolStripMenuItem, Me.ToolStripSeparator6, Me.SoftwaresToolStripMenuItem, Me.ToolStripSeparator7, Me.ComputersToolStripMenuItem, Me.ToolStripSeparator9, Me.VendorsToolStripMenuItem, Me.ToolStripSeparator12, Me.ViewStockToolStripMenuItem, Me.ToolStripSeparator13, Me.NotWorkingListToolStripMenuItem})
         Me.ViewToolStripMenuItem.Name = "ViewToolStripMenuItem"
         Me.ViewToolStripMenuItem.Size = New System.Drawing.Size(41, 20)
         Me.ViewToolStripMenuItem.Text = "&View"
@@ -239,11 +239,11 @@ Partial Class Form1
         Me.ToolStripSeparator8.Name = "ToolStripSeparator8"
         Me.ToolStripSeparator8.Size = New System.Drawing.Size(160, 6)
         '
-        'ToolStripMenuItem10
+        'LabsToolStripMenuItem
         '
-        Me.ToolStripMenuItem10.Name = "ToolStripMenuItem10"
-        Me.ToolStripMenuItem10.Size = New System.Drawing.Size(163, 22)
-        Me.ToolStripMenuItem10.Text = "&Labs"
+        Me.LabsToolStripMenuItem.Name = "LabsToolStripMenuItem"
+        Me.LabsToolStripMenuItem.Size = New System.Drawing.Size(163, 22)
+        Me.LabsToolStripMenuItem.Text = "&Labs"
         '
         'ToolStripSeparator6
         '
@@ -283,11 +283,11 @@ Partial Class Form1
         Me.ToolStripSeparator12.Name = "ToolStripSeparator12"
         Me.ToolStripSeparator12.Size = New System.Drawing.Size(160, 6)
         '
-        'StockToolStripMenuItem1
+        'ViewStockToolStripMenuItem
         '
-        Me.StockToolStripMenuItem1.Name = "StockToolStripMenuItem1"
-        Me.StockToolStripMenuItem1.Size = New System.Drawing.Size(163, 22)
-        Me.StockToolStripMenuItem1.Text = "&Stock"
+        Me.ViewStockToolStripMenuItem.Name = "ViewStockToolStripMenuItem"
+        Me.ViewStockToolStripMenuItem.Size = New System.Drawing.Size(163, 22)
+        Me.ViewStockToolStripMenuItem.Text = "&Stock"
         '
         'ToolStripSeparator13
         '
@@ -309,7 +309,7 @@ Partial Class Form1
         '
         'ViewComputersToolStripMenuItem
         '
-        Me.ViewComputersToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RamWiseToolStripMenuItem, Me.HDDViseToolStripMenuItem, Me.ToolStripMenuItem1, Me.ToolStripSeparator3, Me.ToolStripMenuItem6, Me.ToolStripMenuItem7, Me.ToolStripSeparator4, Me.ALLToolStripMenuItem})
+        Me.ViewComputersToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RamWiseToolStripMenuItem, Me.HDDViseToolStripMenuItem, Me.LabViseToolStripMenuItem, Me.ToolStripSeparator3, Me.RentalComputersToolStripMenuItem, Me.OwnedComputersToolStripMenuItem, Me.ToolStripSeparator4, Me.ALLToolStripMenuItem})
         Me.ViewComputersToolStripMenuItem.Name = "ViewComputersToolStripMenuItem"
         Me.ViewComputersToolStripMenuItem.Size = New System.Drawing.Size(162, 22)
         Me.ViewComputersToolStripMenuItem.Text = "&View Computers"
@@ -326,28 +326,28 @@ Partial Class Form1
         Me.HDDViseToolStripMenuItem.Size = New System.Drawing.Size(176, 22)
         Me.HDDViseToolStripMenuItem.Text = "&HDD Vise"
         '
-        'ToolStripMenuItem1
+        'LabViseToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(176, 22)
-        Me.ToolStripMenuItem1.Text = "Lab &Vise"
+        Me.LabViseToolStripMenuItem.Name = "LabViseToolStripMenuItem"
+        Me.LabViseToolStripMenuItem.Size = New System.Drawing.Size(176, 22)
+        Me.LabViseToolStripMenuItem.Text = "Lab &Vise"
         '
         'ToolStripSeparator3
         '
         Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
         Me.ToolStripSeparator3.Size = New System.Drawing.Size(173, 6)
         '
-        'ToolStripMenuItem6
+        'RentalComputersToolStripMenuItem
         '
-        Me.ToolStripMenuItem6.Name = "ToolStripMenuItem6"
-        Me.ToolStripMenuItem6.Size = New System.Drawing.Size(176, 22)
-        Me.ToolStripMenuItem6.Text = "&Rental Computers"
+        Me.RentalComputersToolStripMenuItem.Name = "RentalComputersToolStripMenuItem"
+        Me.RentalComputersToolStripMenuItem.Size = New System.Drawing.Size(176, 22)
+        Me.RentalComputersToolStripMenuItem.Text = "&Rental Computers"
         '
-        'ToolStripMenuItem7
+        'OwnedComputersToolStripMenuItem
         '
-        Me.ToolStripMenuItem7.Name = "ToolStripMenuItem7"
-        Me.ToolStripMenuItem7.Size = New System.Drawing.Size(176, 22)
-        Me.ToolStripMenuItem7.Text = "&Owned Computers"
+        Me.OwnedComputersToolStripMenuItem.Name = "OwnedComputersToolStripMenuItem"
+        Me.OwnedComputersToolStripMenuItem.Size = New System.Drawing.Size(176, 22)
+        Me.OwnedComputersToolStripMenuItem.Text = "&Owned Computers"
         '
         'ToolStripSeparator4
         '
@@ -391,7 +391,7 @@ Partial Class Form1
 
     End Sub
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents LoginToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ChangePasswordToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AssetManagementToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -403,23 +403,23 @@ Partial Class Form1
     Friend WithEvents RamWiseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HDDViseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ALLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LabViseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ViewSoftwaresToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AllSoftwareToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoginToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddNewSoftwareToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents AddNewComputerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TypeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RentalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OwnedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RentalComputersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OwnedComputersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents VendorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddNewProductToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddLabToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ViewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AssetsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -427,7 +427,7 @@ Partial Class Form1
     Friend WithEvents SoftwaresToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ComputersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LabsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
@@ -437,7 +437,7 @@ Partial Class Form1
     Friend WithEvents NotWorkingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents StockToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewStockToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NotWorkingListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
 

@@ -14,7 +14,7 @@ Public Class Form1
     ''' Change Password and Exit remain reachable while locked.
     ''' </summary>
     Sub Lock()
-        ToolStripMenuItem4.Text = "&Login"
+        LoginToolStripMenuItem.Text = "&Login"
         AssetManagementToolStripMenuItem.Enabled = False
         OrganisationDetailsToolStripMenuItem.Enabled = False
         ReportToolStripMenuItem.Enabled = False
@@ -22,7 +22,7 @@ Public Class Form1
 
     End Sub
     Sub UnLock()
-        ToolStripMenuItem4.Text = "&LogOut"
+        LoginToolStripMenuItem.Text = "&LogOut"
         AssetManagementToolStripMenuItem.Enabled = True
         OrganisationDetailsToolStripMenuItem.Enabled = True
         ReportToolStripMenuItem.Enabled = True
@@ -41,17 +41,17 @@ Public Class Form1
     End Sub
 
 
-    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
+    Private Sub LoginToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoginToolStripMenuItem.Click
         ' The caption text doubles as the login state. Lock and UnLock set exactly "&Login" and
         ' "&LogOut", and the ampersand is part of the comparison. Renaming the caption in the
         ' designer or in either method breaks this toggle.
-        If ToolStripMenuItem4.Text = "&Login" Then
+        If LoginToolStripMenuItem.Text = "&Login" Then
             ' MdiParent has to be assigned before Show so the login box opens inside this window
             ' rather than as a separate top-level form.
             LoginBox.MdiParent = Me
             LoginBox.Show()
 
-        ElseIf ToolStripMenuItem4.Text = "&LogOut" Then
+        ElseIf LoginToolStripMenuItem.Text = "&LogOut" Then
             ' Clearing the shared name and locking the menus are the whole logout; windows that
             ' are already open stay open.
             UserName = ""
@@ -77,7 +77,7 @@ Public Class Form1
     End Sub
 
 
-    Private Sub ToolStripMenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem6.Click
+    Private Sub RentalComputersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RentalComputersToolStripMenuItem.Click
         Rentalmac.MdiParent = Me
         ' The report and listing windows are maximized inside the MDI area. The state is set
         ' before Show so they appear at full size on first display.
@@ -90,17 +90,17 @@ Public Class Form1
         VendorDetails.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem8.Click
+    Private Sub AddNewProductToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNewProductToolStripMenuItem.Click
         productdetails.MdiParent = Me
         productdetails.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem9.Click
+    Private Sub AddLabToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddLabToolStripMenuItem.Click
         LabDetails.MdiParent = Me
         LabDetails.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
+    Private Sub AddNewSoftwareToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNewSoftwareToolStripMenuItem.Click
         SoftwareDetalis.MdiParent = Me
         SoftwareDetalis.Show()
     End Sub
@@ -110,7 +110,7 @@ Public Class Form1
         sType.Show()
     End Sub
 
-    Private Sub TypeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TypeToolStripMenuItem.Click
+    Private Sub RentalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RentalToolStripMenuItem.Click
         ComputerAdd.MdiParent = Me
         ' Both the Rental and Owned entries open the same default ComputerAdd instance. Only Type
         ' tells them apart, so it is assigned before Show.
@@ -134,7 +134,7 @@ Public Class Form1
         View_Products.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem10.Click
+    Private Sub LabsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabsToolStripMenuItem.Click
         View_labs.MdiParent = Me
         View_labs.Show()
         
@@ -177,13 +177,13 @@ Public Class Form1
         HDDVISE.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub LabViseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabViseToolStripMenuItem.Click
         LabVise.MdiParent = Me
         LabVise.WindowState = FormWindowState.Maximized
         LabVise.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem7.Click
+    Private Sub OwnedComputersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OwnedComputersToolStripMenuItem.Click
         Ownedmac.MdiParent = Me
         Ownedmac.WindowState = FormWindowState.Maximized
         Ownedmac.Show()
@@ -215,7 +215,7 @@ Public Class Form1
         NtWorking_details.Show()
     End Sub
 
-    Private Sub StockToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StockToolStripMenuItem1.Click
+    Private Sub ViewStockToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewStockToolStripMenuItem.Click
         Stock_details.MdiParent = Me
         Stock_details.DataGridView1.ReadOnly = True
         Stock_details.Show()

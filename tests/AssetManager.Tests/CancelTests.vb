@@ -2,8 +2,8 @@ Public Class CancelTests
     ''' <summary>The menu entry that opens an entry window, and the window.</summary>
     Public Shared ReadOnly Windows As New TheoryData(Of String, String) From {
         {"CreateNewAssetToolStripMenuItem", "CreateAsset"}, {"VendorToolStripMenuItem", "VendorDetails"},
-        {"OwnedToolStripMenuItem", "ComputerAdd"}, {"ToolStripMenuItem8", "productdetails"},
-        {"SoftwareTypeToolStripMenuItem", "sType"}, {"ToolStripMenuItem5", "SoftwareDetalis"}}
+        {"OwnedToolStripMenuItem", "ComputerAdd"}, {"AddNewProductToolStripMenuItem", "productdetails"},
+        {"SoftwareTypeToolStripMenuItem", "sType"}, {"AddNewSoftwareToolStripMenuItem", "SoftwareDetalis"}}
 
     <Theory, MemberData(NameOf(Windows))>
     Public Sub CancelClosesTheWindow(ByVal menu As String, ByVal window As String)

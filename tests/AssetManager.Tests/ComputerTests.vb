@@ -27,7 +27,7 @@ Public Class ComputerTests
     Public Sub RentalComputerIsStoredAndViewComputersUpdatesIt()
         Run(Sub()
                 Sql("insert into VendorDet values('ACME', '12345', 'main road')")
-                Dim window = Opened(Main.TypeToolStripMenuItem)
+                Dim window = Opened(Main.RentalToolStripMenuItem)
                 Assert.Equal("TELVOMEX-01", window.PcId.Text)
                 Assert.Equal("Computer Added Successfully", Answer(Sub() window.Button1.PerformClick()))
                 Assert.Equal("TELVOMEX-01|Physics 1|PHYSICS|1 GB|80 GB|Intel Core i3|1|0|0|Rental|ACME", Sql(Stored))
@@ -84,7 +84,7 @@ Public Class ComputerTests
         Run(Sub()
                 LogIn("admin", "admin")
                 Dim text = Answer(Sub()
-                                      Main.TypeToolStripMenuItem.PerformClick()
+                                      Main.RentalToolStripMenuItem.PerformClick()
                                       Dim window = App.ComputerAdd
                                       Dim until = Date.Now.AddSeconds(10)
                                       While window.Visible AndAlso Date.Now < until

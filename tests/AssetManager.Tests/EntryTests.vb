@@ -3,14 +3,14 @@ Public Class EntryTests
     Public Sub AddLabProposesTheNextCodeAndStoresTheNameUpperCased()
         Run(Sub()
                 LogIn("admin", "admin")
-                Main.ToolStripMenuItem9.PerformClick()
+                Main.AddLabToolStripMenuItem.PerformClick()
                 Dim window = App.LabDetails
                 Assert.Equal("LAB - 01", window.LabCode.Text)
                 window.LabName.Text = "physics"
                 window.LabDisc.Text = "first floor"
                 window.Button1.PerformClick()
                 Assert.Equal("LAB - 02", window.LabCode.Text)
-                Main.ToolStripMenuItem10.PerformClick()
+                Main.LabsToolStripMenuItem.PerformClick()
                 Assert.Equal({"LAB - 01|PHYSICS|first floor"}, Cells(App.View_labs.DataGridView1))
                 ' Past nine the number keeps two digits.
                 Sql(String.Concat(Enumerable.Range(3, 7).Select(Function(i) $"insert into LabDetails values('LAB - 0{i}', 'L{i}', '');")))
@@ -29,7 +29,7 @@ Public Class EntryTests
     Public Sub AddProductStoresItWithEmptyStockAndNotWorkingRows()
         Run(Sub()
                 LogIn("admin", "admin")
-                Main.ToolStripMenuItem8.PerformClick()
+                Main.AddNewProductToolStripMenuItem.PerformClick()
                 App.productdetails.proname.Text = "pc"
                 App.productdetails.proDis.Text = "desktop"
                 Assert.StartsWith("New Product Added Successfully", Answer(Sub() App.productdetails.Button1.PerformClick()))
@@ -48,7 +48,7 @@ Public Class EntryTests
                 App.sType.SofType.Text = "OS"
                 App.sType.sofDis.Text = "operating systems"
                 App.sType.Button1.PerformClick()
-                Main.ToolStripMenuItem5.PerformClick()
+                Main.AddNewSoftwareToolStripMenuItem.PerformClick()
                 Dim window = App.SoftwareDetalis
                 Assert.Equal("OS", window.SoftType.Text)
                 window.SoftName.Text = "Linux"
@@ -78,7 +78,7 @@ Public Class EntryTests
     Public Shared ReadOnly AddWindows As New TheoryData(Of String, String, String) From {
         {"VendorToolStripMenuItem", "VendorDetails", "VendorDet"},
         {"SoftwareTypeToolStripMenuItem", "sType", "Softwaretype"},
-        {"ToolStripMenuItem5", "SoftwareDetalis", "SoftwareDetails"}}
+        {"AddNewSoftwareToolStripMenuItem", "SoftwareDetalis", "SoftwareDetails"}}
 
     <Theory, MemberData(NameOf(AddWindows))>
     Public Sub AnAddThatFailsLeavesTheNextOneWorking(ByVal menu As String, ByVal window As String, ByVal table As String)

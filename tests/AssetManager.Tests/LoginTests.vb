@@ -11,7 +11,7 @@ Public Class LoginTests
                 Assert.Null(LogIn("admin", "admin"))
                 Assert.True(Unlocked())
                 Assert.Equal("admin", Asset_Manager.Form1.UserName)
-                Main.ToolStripMenuItem4.PerformClick()
+                Main.LoginToolStripMenuItem.PerformClick()
                 Assert.False(Main.AssetManagementToolStripMenuItem.Enabled Or Main.OrganisationDetailsToolStripMenuItem.Enabled Or Main.ReportToolStripMenuItem.Enabled Or Main.ViewToolStripMenuItem.Enabled)
                 Assert.Equal("", Asset_Manager.Form1.UserName)
             End Sub)

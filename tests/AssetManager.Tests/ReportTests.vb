@@ -7,8 +7,8 @@ Public Class ReportTests
     ''' <summary>Each report's menu entry and window, and the rows it shows in their order.</summary>
     Public Shared ReadOnly Reports As New TheoryData(Of String, String, String()) From {
         {"RamWiseToolStripMenuItem", "Ramvise", {Rented, Owned}}, {"HDDViseToolStripMenuItem", "HDDVISE", {Rented, Owned}},
-        {"ToolStripMenuItem1", "LabVise", {Rented, Owned}}, {"ToolStripMenuItem6", "Rentalmac", {Rented}},
-        {"ToolStripMenuItem7", "Ownedmac", {Owned}}, {"ALLToolStripMenuItem", "AllCom", {Owned, Rented}},
+        {"LabViseToolStripMenuItem", "LabVise", {Rented, Owned}}, {"RentalComputersToolStripMenuItem", "Rentalmac", {Rented}},
+        {"OwnedComputersToolStripMenuItem", "Ownedmac", {Owned}}, {"ALLToolStripMenuItem", "AllCom", {Owned, Rented}},
         {"AllSoftwareToolStripMenuItem", "AllSoft", {"Linux|OS|1|10"}}}
 
     <Theory, MemberData(NameOf(Reports))>

@@ -12,7 +12,7 @@ Public Class StartTests
     Public Sub ExitClosesTheProgramsWindows()
         Run(Sub()
                 LogIn("admin", "admin")
-                Main.ToolStripMenuItem9.PerformClick()
+                Main.AddLabToolStripMenuItem.PerformClick()
                 Main.ExitToolStripMenuItem.PerformClick()
                 Assert.Empty(Application.OpenForms)
             End Sub)

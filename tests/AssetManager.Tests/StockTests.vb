@@ -1,7 +1,7 @@
 Public Class StockTests
     ''' <summary>The menu entry that edits, the one that only views, the window, its table.</summary>
     Public Shared ReadOnly Windows As New TheoryData(Of String, String, String, String) From {
-        {"StockToolStripMenuItem", "StockToolStripMenuItem1", "Stock_details", "Stock"},
+        {"StockToolStripMenuItem", "ViewStockToolStripMenuItem", "Stock_details", "Stock"},
         {"NotWorkingToolStripMenuItem", "NotWorkingListToolStripMenuItem", "NtWorking_details", "NotWorking"}}
 
     Private Shared Function Grid(ByVal window As String) As DataGridView

@@ -65,7 +65,7 @@ Module Ui
 
     ''' <summary>File → Login with these, OK; returns the message it gave, or Nothing.</summary>
     Public Function LogIn(ByVal user As String, ByVal password As String) As String
-        Main.ToolStripMenuItem4.PerformClick()
+        Main.LoginToolStripMenuItem.PerformClick()
         App.LoginBox.UsernameTextBox.Text = user
         App.LoginBox.PasswordTextBox.Text = password
         Return Answer(Sub() App.LoginBox.OK.PerformClick())
