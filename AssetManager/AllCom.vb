@@ -6,13 +6,13 @@ Public Class AllCom
     ''' loaded when the form opened.
     ''' </summary>
     Dim cry As New AllComputers
-    Private Sub Ramvise_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim dsds As New Asset_Manager.BrataVoDataSet4
-        Dim tata As New ComputerDetTableAdapter
+    Private Sub AllCom_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim ds As New Asset_Manager.BrataVoDataSet4
+        Dim da As New ComputerDetTableAdapter
         ' Only the ComputerDet table is filled, and it must be filled before SetDataSource so the
         ' report binds to loaded rows.
-        tata.Fill(dsds.ComputerDet)
-        cry.SetDataSource(dsds)
+        da.Fill(ds.ComputerDet)
+        cry.SetDataSource(ds)
         CrystalReportViewer1.ReportSource = cry
         CrystalReportViewer1.Zoom(70)
     End Sub

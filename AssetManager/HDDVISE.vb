@@ -4,13 +4,13 @@ Public Class HDDVISE
     ''' loaded at form load.
     ''' </summary>
     Dim cry As New HDDViseReport
-    Private Sub Ramvise_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim cmd As New BrataVoDataSet4
-        Dim cmdTableAdapter As New BrataVoDataSet4TableAdapters.ComputerDetTableAdapter
-        cmdTableAdapter.Fill(cmd.ComputerDet)
+    Private Sub HDDVISE_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim ds As New BrataVoDataSet4
+        Dim da As New BrataVoDataSet4TableAdapters.ComputerDetTableAdapter
+        da.Fill(ds.ComputerDet)
         ' The data is attached before the report goes to the viewer, so the first render shows the
         ' filled rows.
-        cry.SetDataSource(cmd)
+        cry.SetDataSource(ds)
         Me.CrystalReportViewer1.ReportSource = cry
         Me.CrystalReportViewer1.Zoom(70)
     End Sub

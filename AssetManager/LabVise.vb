@@ -6,7 +6,7 @@ Public Class LabVise
     ''' when the form opened and are not re-queried.
     ''' </summary>
     Dim cry As New LabViseReport
-    Private Sub Ramvise_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub LabVise_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim ds As New BrataVoDataSet4
         Dim oAdap As New BrataVoDataSet4TableAdapters.ComputerDetTableAdapter

@@ -7,7 +7,7 @@ Public Class Ownedmac
     ''' when the form opened, not freshly queried ones.
     ''' </summary>
     Dim cry As New OwnedReport
-    Private Sub Ramvise_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Ownedmac_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim dsComputers As New BrataVoDataSet4
         Dim daComputers As New BrataVoDataSet4TableAdapters.ComputerDetTableAdapter
         ' Fill must run before SetDataSource so the report binds to loaded rows.

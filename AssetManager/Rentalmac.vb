@@ -8,7 +8,7 @@ Public Class Rentalmac
     ''' </summary>
     Dim cry As New RentalReport
 
-    Private Sub Ramvise_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Rentalmac_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim ds As New BrataVoDataSet4
         Dim da As New BrataVoDataSet4TableAdapters.ComputerDetTableAdapter
         da.Fill(ds.ComputerDet)

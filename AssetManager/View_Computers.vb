@@ -5,7 +5,7 @@ Public Class View_Computers
         Me.ComputerDetTableAdapter.Fill(Me.BrataVoDataSet4.ComputerDet)
     End Sub
 
-    Private Sub GenComputers(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub UpdateComputers(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         ' The grid leaves an edited row pending until the row is left: end its edit first.
         Me.ComputerDetBindingSource.EndEdit()

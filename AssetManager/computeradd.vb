@@ -228,16 +228,13 @@ Public Class ComputerAdd
             End Try
         End If
     End Sub
-    ''' <summary>
-    ''' The parameter con hides the connection field inside this function.
-    ''' </summary>
-    Public Function chError(ByRef con As Control) As Boolean
-        If con.Text = "" Then
-            ErrorProvider1.SetError(con, "Required Field")
-            con.Focus()
+    Public Function chError(ByRef control As Control) As Boolean
+        If control.Text = "" Then
+            ErrorProvider1.SetError(control, "Required Field")
+            control.Focus()
             Return False
         End If
-        ErrorProvider1.SetError(con, "")
+        ErrorProvider1.SetError(control, "")
         Return True
     End Function
 
